@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TortaRen._3
+Namespace ZalsaVan_rev._3
 Partial Public Class BANCO_DE_DADOS
     Inherits Global.System.Data.DataSet
     
@@ -407,14 +407,6 @@ Partial Public Class BANCO_DE_DADOS
     Partial Public Class BLOCO_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of BLOCO_1Row)
         
-        Private columnNOME As Global.System.Data.DataColumn
-        
-        Private columnLARGURA As Global.System.Data.DataColumn
-        
-        Private columnALTURA As Global.System.Data.DataColumn
-        
-        Private columnCOMPRIMENTO As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -424,18 +416,6 @@ Partial Public Class BANCO_DE_DADOS
             Me.InitClass
             Me.EndInit
         End Sub
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_1RowChanging As BLOCO_1RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_1RowChanged As BLOCO_1RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_1RowDeleting As BLOCO_1RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_1RowDeleted As BLOCO_1RowChangeEventHandler
         
     End Class
     

@@ -1,20 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TortaRen._3
+Namespace ZalsaVan_rev._3
 Partial Public Class BANCO_DE_DADOS
     Inherits Global.System.Data.DataSet
     
     Partial Public Class DEFINICOESDataTable
         Inherits Global.System.Data.TypedTableBase(Of DEFINICOESRow)
-        
-        Private columnESCOLHA As Global.System.Data.DataColumn
-        
-        Private columnROTULO As Global.System.Data.DataColumn
-        
-        Private columnLIM_EMB As Global.System.Data.DataColumn
-        
-        Private columnCUSTO_MAT As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event DEFINICOESRowDeleted As DEFINICOESRowChangeEventHandler

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TortaRen._3
+Namespace ZalsaVan_rev._3
 Partial Public Class BANCO_DE_DADOS
     Inherits Global.System.Data.DataSet
     
@@ -260,14 +260,6 @@ Partial Public Class BANCO_DE_DADOS
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class ENT_LAMADataTable
         Inherits Global.System.Data.TypedTableBase(Of ENT_LAMARow)
-        
-        Private columnROT_ADOT As Global.System.Data.DataColumn
-        
-        Private columnEMB_ADOT As Global.System.Data.DataColumn
-        
-        Private columnQNTD_ADOT As Global.System.Data.DataColumn
-        
-        Private columnBLOCO_ADOT As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TortaRen._3
+Namespace ZalsaVan_rev._3
 Partial Public Class BANCO_DE_DADOS
     Inherits Global.System.Data.DataSet
     
@@ -415,28 +415,6 @@ Partial Public Class BANCO_DE_DADOS
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BLOCO_3_T_2DataTable
         Inherits Global.System.Data.TypedTableBase(Of BLOCO_3_T_2Row)
-        
-        Private columnNOME As Global.System.Data.DataColumn
-        
-        Private columnE As Global.System.Data.DataColumn
-        
-        Private columnLARGURA As Global.System.Data.DataColumn
-        
-        Private columnALTURA As Global.System.Data.DataColumn
-        
-        Private columnCOMPRIMENTO As Global.System.Data.DataColumn
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_3_T_2RowChanging As BLOCO_3_T_2RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_3_T_2RowChanged As BLOCO_3_T_2RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_3_T_2RowDeleting As BLOCO_3_T_2RowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event BLOCO_3_T_2RowDeleted As BLOCO_3_T_2RowChangeEventHandler
         
     End Class
     

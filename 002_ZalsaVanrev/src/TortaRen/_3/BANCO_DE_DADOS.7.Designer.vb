@@ -1,22 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace TortaRen._3
+Namespace ZalsaVan_rev._3
 Partial Public Class BANCO_DE_DADOS
     Inherits Global.System.Data.DataSet
     
     Partial Public Class BLOCO_4DataTable
         Inherits Global.System.Data.TypedTableBase(Of BLOCO_4Row)
-        
-        Private columnNOME As Global.System.Data.DataColumn
-        
-        Private columnE As Global.System.Data.DataColumn
-        
-        Private columnLARGURA As Global.System.Data.DataColumn
-        
-        Private columnALTURA As Global.System.Data.DataColumn
-        
-        Private columnCOMPRIMENTO As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event BLOCO_4RowChanged As BLOCO_4RowChangeEventHandler
@@ -217,20 +207,6 @@ Partial Public Class BANCO_DE_DADOS
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BLOCO_5_T_1DataTable
         Inherits Global.System.Data.TypedTableBase(Of BLOCO_5_T_1Row)
-        
-        Private columnNOME As Global.System.Data.DataColumn
-        
-        Private columnE As Global.System.Data.DataColumn
-        
-        Private columnA As Global.System.Data.DataColumn
-        
-        Private columnB As Global.System.Data.DataColumn
-        
-        Private columnC As Global.System.Data.DataColumn
-        
-        Private columnD As Global.System.Data.DataColumn
-        
-        Private columnALTURA As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -514,7 +514,7 @@ Partial Public Class BANCO_DE_DADOS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddCOMP_MICRORow(ByVal row As COMP_MICRORow)
+        Public Overloads Sub AddCOMP_MICRORow(ByVal row As COMP_MICRORow)
             Me.Rows.Add(row)
         End Sub
         
