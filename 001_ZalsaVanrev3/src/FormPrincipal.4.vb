@@ -27,6 +27,7 @@ Partial Public Class FormPrincipal
         Dim q11 As Integer
         Dim q12 As Integer
         Dim tt As Integer
+        Dim A, B, C, D, E As Integer
         Dim wa As DataTable
         Dim a1 As Double
         Dim a2 As Double

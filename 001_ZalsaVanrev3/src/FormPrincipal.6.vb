@@ -6,7 +6,6 @@ Imports System.IO
 Partial Public Class FormPrincipal
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TRAC As TabPage
     Friend WithEvents MaskedTextBox1 As MaskedTextBox
 
     'CRIAÇÃO DAS VARIÁVEIS PARA PODER SALVAR EM PDF
@@ -109,8 +108,8 @@ Partial Public Class FormPrincipal
         End Try
 
         'CRIA FONTES PARA SEREM UTILIZADAS POSTERIORMENTE
-        Dim FontTitulo As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, 1, iTextSharp.text.BaseColor.BLACK)
-        Dim FontTexto As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, 0, iTextSharp.text.BaseColor.BLACK)
+        Dim FontTitulo As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 10, 1, iTextSharp.text.BaseColor.BLACK)
+        Dim FontTexto As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 10, 0, iTextSharp.text.BaseColor.BLACK)
 
         'IMPRIME AS PRIMEIRAS LINHAS, COM CABEÇALHO DO DOCUMENTO EXPORTADO EM PDF
         Dim TITULO1, SUBTITULO, DATA, OBRA, ESPACO As String
@@ -166,7 +165,7 @@ Partial Public Class FormPrincipal
                 Tam_Col = TA.GetLength(1)
 
                 'CRIA AS HEADERS PARA O PDF
-                Dim f As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
+                Dim f As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 10, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
                 Dim table As New PdfPTable(Tam_Col)
                 table.TotalWidth = 500
                 table.LockedWidth = True
@@ -303,8 +302,8 @@ Partial Public Class FormPrincipal
         End Try
 
         'CRIA FONTES PARA SEREM UTILIZADAS POSTERIORMENTE
-        Dim FontTitulo As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, 1, iTextSharp.text.BaseColor.BLACK)
-        Dim FontTexto As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, 0, iTextSharp.text.BaseColor.BLACK)
+        Dim FontTitulo As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 10, 1, iTextSharp.text.BaseColor.BLACK)
+        Dim FontTexto As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 10, 0, iTextSharp.text.BaseColor.BLACK)
 
         'IMPRIME AS PRIMEIRAS LINHAS, COM CABEÇALHO DO DOCUMENTO EXPORTADO EM PDF
         Dim TITULO1, SUBTITULO, DATA, OBRA, ESPACO As String
@@ -359,7 +358,7 @@ Partial Public Class FormPrincipal
                 Tam_Col = TA.GetLength(1)
 
                 'CRIA AS HEADERS PARA O PDF
-                Dim f As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 8, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
+                Dim f As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 8, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
                 Dim table As New PdfPTable(Tam_Col)
                 table.TotalWidth = 500
                 table.LockedWidth = True
@@ -389,7 +388,7 @@ Partial Public Class FormPrincipal
                 doc.Add(p1)
 
                 'IMPRIME O PREÇO TOTAL DA ESTACA
-                Dim FontValores As New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.HELVETICA, 8, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
+                Dim FontValores As New iTextSharp.text.Font(iTextSharp.text.Font.HELVETICA, 8, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
                 ' The total is read from the type's total text as already shown. The trailing
                 ' spaces keep it away from the right margin.
                 p1 = New Paragraph(New Phrase("CUSTO TOTAL:  " & lista_soma(Tipo_de_Estaca).text & "      ", FontValores))

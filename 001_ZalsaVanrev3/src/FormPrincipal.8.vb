@@ -500,7 +500,7 @@ Partial Public Class FormPrincipal
     ''' </summary>
     Private Sub Altera_ComboBox(CB, Lista)
         CB.Items.Clear()
-        For Each e In Lista
+        For Each e As Object In Lista
             CB.Items.Add(e)
         Next
         ' The empty string is always added last, so the list ends with a blank choice, even when

@@ -22,11 +22,6 @@ Partial Public Class FormPrincipal
 
     Friend WithEvents COMP_HELICEDataGridView As DataGridView
     Friend WithEvents COMP_QUADRADADataGridView As DataGridView
-    Friend WithEvents COMP_MICRODataGridView As DataGridView
-    Friend WithEvents TRAC_BROCADataGridView As DataGridView
-    Friend WithEvents TRAC_HELICEDataGridView As DataGridView
-    Friend WithEvents TRAC_QUADRADADataGridView As DataGridView
-    Friend WithEvents TRAC_VAZADADataGridView As DataGridView
 
     ''' <summary>
     ''' No return type is declared, so this returns Object and callers use the grid late-bound. Both

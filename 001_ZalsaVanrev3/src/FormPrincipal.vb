@@ -93,7 +93,7 @@ Partial Public Class FormPrincipal
         OpenFileDialog1.Filter = "XML (*.xml)|*.xml"
         If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         endereco = OpenFileDialog1.FileName()
-        Dim LEITARED As Xml.XmlReader = Xml.XmlReader.Create(endereco, New Xml.XmlReaderSettings())
+        Dim LEITARED As System.Xml.XmlReader = System.Xml.XmlReader.Create(endereco, New System.Xml.XmlReaderSettings())
         ' ReadXml merges into existing rows, so the tables are cleared first to avoid mixing two
         ' projects.
         BANCO_DE_DADOS.Clear()

@@ -1,5 +1,5 @@
 Imports ZalsaVan_rev._3
-Namespace Global.TortaRen._3
+Namespace Global.ZalsaVan_rev._3
 Partial Class FormPrincipal
     Inherits System.Windows.Forms.Form
 
