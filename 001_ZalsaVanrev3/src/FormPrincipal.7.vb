@@ -11,7 +11,7 @@ Partial Public Class FormPrincipal
         LOG()
     End Sub
 
-    Private Sub CALCULAR_RAIZ_Click(sender As Object, e As EventArgs)
+    Private Sub CALCULAR_RAIZ_Click(sender As Object, e As EventArgs) Handles CALCULAR_RAIZ.Click
         APAGAR_COMP_TRAC("RAIZ")
         CALCULAR("RAIZ")
         SOLUCAO_TODOS("RAIZ")
@@ -228,13 +228,13 @@ Partial Public Class FormPrincipal
     End Sub
 
 
-    Private Sub Dgv_Pds_EditingControlShowing2(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+    Private Sub Dgv_Pds_EditingControlShowing2(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles FURO_02DataGridView.EditingControlShowing
         If CType(sender, DataGridView).CurrentCell.ColumnIndex = 2 Then
             AddHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         End If
     End Sub
 
-    Private Sub Txt_limite_de_sondagemKeyPress2(sender As Object, e As KeyPressEventArgs)
+    Private Sub Txt_limite_de_sondagemKeyPress2(sender As Object, e As KeyPressEventArgs) Handles Txt_Limite_F02.KeyPress
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If
@@ -272,7 +272,7 @@ Partial Public Class FormPrincipal
         ALTERA_DGVCOMBOBOX_ROTULO_FURO(FURO_06DataGridView)
     End Sub
 
-    Private Sub Btn_Nova_broca_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Nova_broca_Click(sender As Object, e As EventArgs) Handles Btn_Nova_broca.Click
         ' Pile tables are picked by position: 7 broca, 8 helice, 9 raiz, 10 quadrada, 11 micro, 12
         ' lama, 13 vazada. Reordering the tables in BANCO_DE_DADOS breaks these buttons.
         numero_de_linhas_estacas(7)
@@ -307,7 +307,7 @@ Partial Public Class FormPrincipal
         Altera_ComboBox(PAD_ROTULO_BROCA, Lista_Rotulo(ET("BROCA", "EST")))
     End Sub
 
-    Private Sub PAD_ROTULO_RAIZ_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub PAD_ROTULO_RAIZ_MouseUp(sender As Object, e As MouseEventArgs) Handles PAD_ROTULO_RAIZ.MouseUp
         Altera_ComboBox(PAD_ROTULO_RAIZ, Lista_Rotulo(ET("RAIZ", "EST")))
     End Sub
 

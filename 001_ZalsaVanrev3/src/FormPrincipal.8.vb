@@ -71,7 +71,7 @@ Partial Public Class FormPrincipal
         Padroniza_DGV("LAMA", "EMBUT")
     End Sub
 
-    Private Sub PAD_QTD_LAMA_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PAD_QTD_LAMA_TextChanged(sender As Object, e As EventArgs) Handles PAD_QTD_LAMA.TextChanged
         Padroniza_DGV("LAMA", "QTD")
     End Sub
 
@@ -87,15 +87,15 @@ Partial Public Class FormPrincipal
         Padroniza_DGV("MICRO", "QTD")
     End Sub
 
-    Private Sub PAD_ROTULO_RAIZ_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub PAD_ROTULO_RAIZ_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PAD_ROTULO_RAIZ.SelectedIndexChanged
         Padroniza_DGV("RAIZ", "ROTULO")
     End Sub
 
-    Private Sub PAD_EMBUT_RAIZ_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PAD_EMBUT_RAIZ_TextChanged(sender As Object, e As EventArgs) Handles PAD_EMBUT_RAIZ.TextChanged
         Padroniza_DGV("RAIZ", "EMBUT")
     End Sub
 
-    Private Sub PAD_QTD_RAIZ_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PAD_QTD_RAIZ_TextChanged(sender As Object, e As EventArgs) Handles PAD_QTD_RAIZ.TextChanged
         Padroniza_DGV("RAIZ", "QTD")
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class FormPrincipal
         Call ADICIONA_PILAR("VAZADA")
     End Sub
 
-    Private Sub ADICIONA_PILAR_RAIZ_Click(sender As Object, e As EventArgs)
+    Private Sub ADICIONA_PILAR_RAIZ_Click(sender As Object, e As EventArgs) Handles ADICIONA_PILAR_RAIZ.Click
         Call ADICIONA_PILAR("RAIZ")
     End Sub
 
@@ -268,11 +268,11 @@ Partial Public Class FormPrincipal
         Call APAGAR_PILAR("VAZADA")
     End Sub
 
-    Private Sub APAGA_PILAR_RAIZ_Click(sender As Object, e As EventArgs)
+    Private Sub APAGA_PILAR_RAIZ_Click(sender As Object, e As EventArgs) Handles APAGA_PILAR_RAIZ.Click
         Call APAGAR_PILAR("RAIZ")
     End Sub
 
-    Private Sub APAGA_PILAR_LAMA_Click(sender As Object, e As EventArgs)
+    Private Sub APAGA_PILAR_LAMA_Click(sender As Object, e As EventArgs) Handles APAGA_PILAR_LAMA.Click
         Call APAGAR_PILAR("LAMA")
     End Sub
 

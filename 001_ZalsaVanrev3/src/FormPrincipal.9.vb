@@ -219,7 +219,7 @@ Partial Public Class FormPrincipal
     ''' <summary>
     ''' Same rule as the BROCA grid, applied to the RAIZ load grid.
     ''' </summary>
-    Private Sub PILARES_CARGAS_DGV_RAIZ_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub PILARES_CARGAS_DGV_RAIZ_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PILARES_CARGAS_DGV_RAIZ.CellEndEdit
         Dim row_index As Integer
         Dim column_index As Integer
         Dim Pilar_carga As Double
@@ -238,7 +238,7 @@ Partial Public Class FormPrincipal
     ''' <summary>
     ''' Same rule as the BROCA grid, applied to the LAMA load grid.
     ''' </summary>
-    Private Sub PILARES_CARGAS_DGV_LAMA_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub PILARES_CARGAS_DGV_LAMA_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PILARES_CARGAS_DGV_LAMA.CellEndEdit
         Dim row_index As Integer
         Dim column_index As Integer
         Dim Pilar_carga As Double
