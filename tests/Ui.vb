@@ -1,5 +1,7 @@
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Starts the program as its own start does and drives it as a user would.</summary>
 Public Module Ui
 
@@ -15,6 +17,16 @@ Public Module Ui
         Application.DoEvents()
         Return f
     End Function
+
+    ''' <summary>Brings a control into view as a user would, clicking each tab that holds it.</summary>
+    Public Sub Mostrar(controle As Control)
+        Dim c As Control = controle
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>
     ''' Runs acao and answers each modal window it opens, as a user would: a message box is

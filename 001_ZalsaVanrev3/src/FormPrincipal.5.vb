@@ -73,20 +73,23 @@ Partial Public Class FormPrincipal
         Solucao = -1
         Lin_resp = 99999999
         ''''=======VARIAVEIS COM ENTRADA NO BANCO DE DADOS===================================================================================================================================================
-        p_y = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(1), Double)
-        p_x = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(2), Double)
-        d = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(3), Double)
         diame = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(4), Integer)
 
         'VERIFICANDO SE OS COMPRIMENTOS SÃO NULOS
         If IsDBNull(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(1)) Then
             p_y = 0
+        Else
+            p_y = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(1), Double)
         End If
         If IsDBNull(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(2)) Then
             p_x = 0
+        Else
+            p_x = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(2), Double)
         End If
         If IsDBNull(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(3)) Then
             d = 0
+        Else
+            d = CType(BANCO_DE_DADOS.PILARES_CARGAS.Rows(I_PILAR).Item(3), Double)
         End If
 
         ''''''COLUNA DE tens adm estacas============================================
@@ -106,7 +109,7 @@ Partial Public Class FormPrincipal
                 TEN_ADM_2 = 3
             Case "RAIZ"
                 I_COEFIC = 4
-            Case "ESCAVADA"
+            Case "LAMA"
                 I_COEFIC = 5
             Case "MICRO"
                 I_COEFIC = 6
@@ -306,14 +309,14 @@ Partial Public Class FormPrincipal
                 X0 = 2.5 * BANCO_DE_DADOS.Tables(ET(TIPO_ESTACA, "EST")).Rows(y_est).Item(1) / 100
                 If X0 <= COMP_CA Then
                     ' When ENT column 1 is null, the pile count is chosen from the COMP table:
-                    ' take the last row whose column 1 is below VAMX, then the first row after
+                    ' take the last row whose capacity (column y_est + 2) is below VAMX, then the first row after
                     ' it with a larger count. Last throws InvalidOperationException if no row
                     ' is below VAMX, so the first COMP row must hold a value below any
                     ' expected load.
                     If IsDBNull(BANCO_DE_DADOS.Tables(ET(TIPO_ESTACA, "ENT")).Rows(I_PILAR).Item(1)) Then
                         ABA_ESTACAS = ET(TIPO_ESTACA, "COMP")
                         Dim LINHA_COMP As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
-                                                     Where LINHA.Item(1) < VAMX
+                                                     Where LINHA.Item(y_est + 2) < VAMX
                                                      Select LINHA.Item(0)).Last
                         Dim N_COMP As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                                  Where LINHA.Item(0) > LINHA_COMP
@@ -327,12 +330,12 @@ Partial Public Class FormPrincipal
                         RK_COMP = N_COMP
                         TENSAO_ADM_1 = R_COMP
                         ' A VAMN of zero or less means the least loaded pile is pulled, so its
-                        ' size is checked against the TRAC table using the absolute value.
+                        ' size is checked against the TRAC table using absolute values.
                         ' Otherwise the COMP table is used again with VAMN.
                         If VAMN <= 0 Then
                             ABA_ESTACAS = ET(TIPO_ESTACA, "TRAC")
                             Dim LINHA_TRAC As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
-                                                         Where LINHA.Item(1) < Math.Abs(VAMN)
+                                                         Where Math.Abs(CDbl(LINHA.Item(y_est + 2))) < Math.Abs(VAMN)
                                                          Select LINHA.Item(0)).Last
                             Dim N_TRAC = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                           Where LINHA.Item(0) > LINHA_TRAC
@@ -345,7 +348,7 @@ Partial Public Class FormPrincipal
                         Else
                             ABA_ESTACAS = ET(TIPO_ESTACA, "COMP")
                             Dim LINHA_TRAC As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
-                                                         Where LINHA.Item(1) < VAMN
+                                                         Where LINHA.Item(y_est + 2) < VAMN
                                                          Select LINHA.Item(0)).Last
                             Dim N_TRAC = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                           Where LINHA.Item(0) > LINHA_TRAC
