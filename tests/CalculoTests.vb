@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class CalculoTests
 
-    Private Function Preparar(tipo As String) As FormPrincipal
+    Friend Shared Function Preparar(tipo As String) As FormPrincipal
         Dim f As FormPrincipal = Ui.AbrirPrograma()
         Dim b As BANCO_DE_DADOS = f.BANCO_DE_DADOS
         Dim nspt() As String = {"0", "0", "6", "10", "15", "20"}
@@ -21,7 +21,7 @@ Public Class CalculoTests
         Return f
     End Function
 
-    Private Function Calcular(f As FormPrincipal, botao As Button) As List(Of String)
+    Friend Shared Function Calcular(f As FormPrincipal, botao As Button) As List(Of String)
         Ui.Mostrar(botao)
         Return Ui.Responder(Sub() botao.PerformClick())
     End Function

@@ -150,7 +150,7 @@ Partial Public Class FormPrincipal
         For Each Tipo_de_Estaca As String In Estacas_salvas
             Dim TABELA As DataTable = BANCO_DE_DADOS.Tables(ET(Tipo_de_Estaca, "SOL"))
             'ASSIM FAZENDO, ELE SÓ IMPRIME O ESTACA
-            If IsDBNull(TABELA(0)) = False Then
+            If TABELA.Rows.Count > 0 AndAlso IsDBNull(TABELA(0)(0)) = False Then
 
                 '           IMPRESSÃO DO ESTACA
                 p1 = New Paragraph(New Chunk("TIPO DE ESTACA: " + Tipo_de_Estaca, FontTexto))
@@ -343,7 +343,7 @@ Partial Public Class FormPrincipal
         For Each Tipo_de_Estaca As String In Estacas_salvas
             Dim TABELA As DataTable = BANCO_DE_DADOS.Tables(ET(Tipo_de_Estaca, "SOL"))
             'ASSIM FAZENDO, ELE SÓ IMPRIME O ESTACA
-            If IsDBNull(TABELA(0)) = False Then
+            If TABELA.Rows.Count > 0 AndAlso IsDBNull(TABELA(0)(0)) = False Then
 
                 '           IMPRESSÃO DO ESTACA
                 p1 = New Paragraph(New Chunk("TIPO DE ESTACA: " + Tipo_de_Estaca, FontTexto))
