@@ -228,13 +228,13 @@ Partial Public Class FormPrincipal
     End Sub
 
 
-    Private Sub Dgv_Pds_EditingControlShowing2(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles FURO_02DataGridView.EditingControlShowing
+    Private Sub Dgv_Pds_EditingControlShowing2(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles FURO_02DataGridView.EditingControlShowing, FURO_03DataGridView.EditingControlShowing, FURO_04DataGridView.EditingControlShowing, FURO_05DataGridView.EditingControlShowing, FURO_06DataGridView.EditingControlShowing
         If CType(sender, DataGridView).CurrentCell.ColumnIndex = 2 Then
             AddHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         End If
     End Sub
 
-    Private Sub Txt_limite_de_sondagemKeyPress2(sender As Object, e As KeyPressEventArgs) Handles Txt_Limite_F02.KeyPress
+    Private Sub Txt_limite_de_sondagemKeyPress2(sender As Object, e As KeyPressEventArgs) Handles Txt_Limite_F02.KeyPress, Txt_Limite_F03.KeyPress, Txt_Limite_F04.KeyPress, Txt_Limite_F05.KeyPress, Txt_Limite_F06.KeyPress
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If
