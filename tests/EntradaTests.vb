@@ -65,6 +65,18 @@ Friend Module Entrada
         Return String.Join(",", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(col).Value))
     End Function
 
+    ''' <summary>Clicks adicionar three times, names the rows A, B and C, selects B and clicks apagar.</summary>
+    Sub ApagarB(adicionar As Button, apagar As Button, g As DataGridView)
+        For i = 0 To 2
+            Clicar(adicionar)
+            Digitar(g, 0, i, "ABC"(i))
+        Next
+        g.CurrentCell = g(0, 1)
+        Clicar(apagar)
+        Assert.Equal("A,C", Coluna(g, 0))
+        Assert.Equal(2, g.DataSource.Count)
+    End Sub
+
 End Module
 
 Public Class FurosTests
@@ -156,6 +168,15 @@ Public Class EstacasTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ApagarLinhaTiraASecaoSelecionada()
+        Programa(Sub(f)
+                     For Each t In Tipos(f)
+                         ApagarB(t.Nova, t.Apagar, t.Grade)
+                     Next
+                 End Sub)
+    End Sub
+
 End Class
 
 Public Class BlocosTests
@@ -177,6 +198,15 @@ Public Class BlocosTests
                              Clicar(b.Adicionar)
                          Next
                          Assert.Equal(9, b.Grade.RowCount)
+                     Next
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApagarLinhaTiraOBlocoSelecionado()
+        Programa(Sub(f)
+                     For Each b In Blocos(f)
+                         ApagarB(b.Adicionar, b.Apagar, b.Grade)
                      Next
                  End Sub)
     End Sub
@@ -209,6 +239,19 @@ Public Class PilaresTests
                      Next
                      Assert.Equal(8, b.PILARES_CARGAS.Count)
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApagarLinhaTiraOPilarESuasLinhasDeCadaTipo()
+        For k = 0 To 6
+            Programa(Sub(f)
+                         Dim aba = Abas(f)(k)
+                         ApagarB(aba.Adicionar, aba.Apagar, aba.Grade)
+                         Assert.Equal("A,C", Coluna(f.PILARES_CARGAS_DGV_BROCA, 0))
+                         Assert.Equal(2, f.BANCO_DE_DADOS.Tables("ENT_" & Nomes(k)).Rows.Count)
+                         Assert.Equal(2, f.BANCO_DE_DADOS.Tables("SOL_" & Nomes(k)).Rows.Count)
+                     End Sub)
+        Next
     End Sub
 
     <Fact>
@@ -285,6 +328,17 @@ Public Class ParametrosTests
                      Clicar(f.Btn_Furo1)
                      Dim cb = Escolher(f.FURO_01DataGridView, 3, 0, 4)
                      Assert.Equal("TURFA", cb.Text)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ApagarLinhaTiraOSoloSelecionado()
+        Programa(Sub(f)
+                     Mostrar(f.COEFICIENTESDataGridView)
+                     f.COEFICIENTESDataGridView.CurrentCell = f.COEFICIENTESDataGridView(0, 1)
+                     Clicar(f.Btn_al_solo)
+                     Assert.Equal("ARGILA,SILTE ARENOSO,AREIA", Coluna(f.COEFICIENTESDataGridView, 0))
+                     Assert.Equal(3, f.BANCO_DE_DADOS.COEFICIENTES.Count)
                  End Sub)
     End Sub
 

@@ -179,75 +179,75 @@ Partial Public Class FormPrincipal
 
         If TIPO_ESTACA = "BROCA" Then
             n_linha = PILARES_CARGAS_DGV_BROCA.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_BROCA.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_BROCA.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "HELICE" Then
             n_linha = PILARES_CARGAS_DGV_HELICE.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_HELICE.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_HELICE.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "VAZADA" Then
             n_linha = PILARES_CARGAS_DGV_VAZADA.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_VAZADA.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_VAZADA.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "QUADRADA" Then
             n_linha = PILARES_CARGAS_DGV_QUADRADA.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_QUADRADA.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_QUADRADA.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "MICRO" Then
             n_linha = PILARES_CARGAS_DGV_MICRO.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_MICRO.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_MICRO.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "LAMA" Then
             n_linha = PILARES_CARGAS_DGV_LAMA.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_LAMA.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_LAMA.DataSource.RemoveAt(n_linha)
         End If
 
         If TIPO_ESTACA = "RAIZ" Then
             n_linha = PILARES_CARGAS_DGV_RAIZ.CurrentCell.RowIndex
-            PILARES_CARGAS_DGV_RAIZ.Rows.RemoveAt(n_linha)
+            PILARES_CARGAS_DGV_RAIZ.DataSource.RemoveAt(n_linha)
         End If
 
         ' Only the ENT grid's count is checked. The SOL grid must also hold a row at n_linha,
         ' which ADICIONA_PILAR keeps true by growing both together; otherwise RemoveAt throws
         ' ArgumentOutOfRangeException. The same holds for each pair below.
         If ENT_BROCADataGridView.Rows.Count > 0 Then
-            ENT_BROCADataGridView.Rows.RemoveAt(n_linha)
-            SOL_BROCADataGridView.Rows.RemoveAt(n_linha)
+            ENT_BROCADataGridView.DataSource.RemoveAt(n_linha)
+            SOL_BROCADataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_HELICEDataGridView.Rows.Count > 0 Then
-            ENT_HELICEDataGridView.Rows.RemoveAt(n_linha)
-            SOL_HELICEDataGridView.Rows.RemoveAt(n_linha)
+            ENT_HELICEDataGridView.DataSource.RemoveAt(n_linha)
+            SOL_HELICEDataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_LAMADataGridView.Rows.Count > 0 Then
-            ENT_LAMADataGridView.Rows.RemoveAt(n_linha)
-            SOL_LAMADataGridView.Rows.RemoveAt(n_linha)
+            ENT_LAMADataGridView.DataSource.RemoveAt(n_linha)
+            SOL_LAMADataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_RAIZDataGridView.Rows.Count > 0 Then
-            ENT_RAIZDataGridView.Rows.RemoveAt(n_linha)
-            SOL_RAIZDataGridView.Rows.RemoveAt(n_linha)
+            ENT_RAIZDataGridView.DataSource.RemoveAt(n_linha)
+            SOL_RAIZDataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_MICRODataGridView.Rows.Count > 0 Then
-            ENT_MICRODataGridView.Rows.RemoveAt(n_linha)
-            SOL_MICRODataGridView.Rows.RemoveAt(n_linha)
+            ENT_MICRODataGridView.DataSource.RemoveAt(n_linha)
+            SOL_MICRODataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_QUADRADADataGridView.Rows.Count > 0 Then
-            ENT_QUADRADADataGridView.Rows.RemoveAt(n_linha)
-            SOL_QUADRADADataGridView.Rows.RemoveAt(n_linha)
+            ENT_QUADRADADataGridView.DataSource.RemoveAt(n_linha)
+            SOL_QUADRADADataGridView.DataSource.RemoveAt(n_linha)
         End If
 
         If ENT_VAZADADataGridView.Rows.Count > 0 Then
-            ENT_VAZADADataGridView.Rows.RemoveAt(n_linha)
-            SOL_VAZADADataGridView.Rows.RemoveAt(n_linha)
+            ENT_VAZADADataGridView.DataSource.RemoveAt(n_linha)
+            SOL_VAZADADataGridView.DataSource.RemoveAt(n_linha)
         End If
 
     End Sub
@@ -383,100 +383,102 @@ Partial Public Class FormPrincipal
 
     Private Sub Btn_Apagar_1Click(sender As Object, e As EventArgs) Handles Btn_Apagar_1.Click
         ' Needs a selected cell; with no selection CurrentCell is Nothing and reading RowIndex
-        ' throws. The same precondition applies to every row-removal handler below.
+        ' throws. The same precondition applies to every row-removal handler below. Rows go through
+        ' the grid's data source, as .NET's Rows.RemoveAt does for a bound grid; Mono's drops only
+        ' the grid row and leaves the data.
         Dim lin_ex_est As Integer = BLOCO_1DataGridView.CurrentCell.RowIndex
-        BLOCO_1DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_1DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_2Est_Click(sender As Object, e As EventArgs) Handles Btn_Al_2Est.Click
         Dim lin_ex_est As Integer = BLOCO_2DataGridView.CurrentCell.RowIndex
-        BLOCO_2DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_2DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_3Est_t1_Click(sender As Object, e As EventArgs) Handles Btn_Al_3Est_t1.Click
         Dim lin_ex_est As Integer = BLOCO_3_T_1DataGridView.CurrentCell.RowIndex
-        BLOCO_3_T_1DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_3_T_1DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_3Est_t2_Click(sender As Object, e As EventArgs) Handles Btn_Al_3Est_t2.Click
         Dim lin_ex_est As Integer = BLOCO_3_T_2DataGridView.CurrentCell.RowIndex
-        BLOCO_3_T_2DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_3_T_2DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_4Est_Click(sender As Object, e As EventArgs) Handles Btn_Al_4Est.Click
         Dim lin_ex_est As Integer = BLOCO_4DataGridView.CurrentCell.RowIndex
-        BLOCO_4DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_4DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_5Est_t1_Click(sender As Object, e As EventArgs) Handles Btn_Al_5Est_t1.Click
         Dim lin_ex_est As Integer = BLOCO_5_T_1DataGridView.CurrentCell.RowIndex
-        BLOCO_5_T_1DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_5_T_1DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_5est_t2_Click(sender As Object, e As EventArgs) Handles Btn_Al_5est_t2.Click
         Dim lin_ex_est As Integer = BLOCO_5_T_2DataGridView.CurrentCell.RowIndex
-        BLOCO_5_T_2DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_5_T_2DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_6Est_Click(sender As Object, e As EventArgs) Handles Btn_Al_6Est.Click
         Dim lin_ex_est As Integer = BLOCO_6DataGridView.CurrentCell.RowIndex
-        BLOCO_6DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_6DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_7Est_Click(sender As Object, e As EventArgs) Handles Btn_Al_7Est.Click
         Dim lin_ex_est As Integer = BLOCO_7DataGridView.CurrentCell.RowIndex
-        BLOCO_7DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_7DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_8Est_t1_Click(sender As Object, e As EventArgs) Handles Btn_Al_8Est_t1.Click
         Dim lin_ex_est As Integer = BLOCO_8DataGridView.CurrentCell.RowIndex
-        BLOCO_8DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_8DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_8Est_t2_Click(sender As Object, e As EventArgs) Handles Btn_Al_8Est_t2.Click
         ' The 8-pile type 2 button works on the BLOCO_DUPLA grid, not on BLOCO_8.
         Dim lin_ex_est As Integer = BLOCO_DUPLADataGridView.CurrentCell.RowIndex
-        BLOCO_DUPLADataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_DUPLADataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_9Est_Click(sender As Object, e As EventArgs) Handles Btn_Al_9Est.Click
         Dim lin_ex_est As Integer = BLOCO_9DataGridView.CurrentCell.RowIndex
-        BLOCO_9DataGridView.Rows.RemoveAt(lin_ex_est)
+        BLOCO_9DataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_broca_Click(sender As Object, e As EventArgs) Handles Btn_Al_broca.Click
         Dim lin_ex_est As Integer = EST_BROCADataGridView.CurrentCell.RowIndex
-        EST_BROCADataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_BROCADataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_helice_Click(sender As Object, e As EventArgs) Handles Btn_Al_helice.Click
         Dim lin_ex_est As Integer = EST_HELICEDataGridView.CurrentCell.RowIndex
-        EST_HELICEDataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_HELICEDataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_quad_Click(sender As Object, e As EventArgs) Handles Btn_Al_quad.Click
         Dim lin_ex_est As Integer = EST_QUADRADADataGridView.CurrentCell.RowIndex
-        EST_QUADRADADataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_QUADRADADataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_vaz_Click(sender As Object, e As EventArgs) Handles Btn_Al_vaz.Click
         Dim lin_ex_est As Integer = EST_VAZADADataGridView.CurrentCell.RowIndex
-        EST_VAZADADataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_VAZADADataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_raiz_Click(sender As Object, e As EventArgs) Handles Btn_Al_raiz.Click
         Dim lin_ex_est As Integer = EST_RAIZDataGridView.CurrentCell.RowIndex
-        EST_RAIZDataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_RAIZDataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_lama_Click(sender As Object, e As EventArgs) Handles Btn_Al_lama.Click
         Dim lin_ex_est As Integer = EST_LAMADataGridView.CurrentCell.RowIndex
-        EST_LAMADataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_LAMADataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_Al_micro_Click(sender As Object, e As EventArgs) Handles Btn_Al_micro.Click
         Dim lin_ex_est As Integer = EST_MICRODataGridView.CurrentCell.RowIndex
-        EST_MICRODataGridView.Rows.RemoveAt(lin_ex_est)
+        EST_MICRODataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     Private Sub Btn_adl_solo_Click(sender As Object, e As EventArgs) Handles Btn_adl_solo.Click
@@ -491,7 +493,7 @@ Partial Public Class FormPrincipal
 
     Private Sub Btn_al_solo_Click(sender As Object, e As EventArgs) Handles Btn_al_solo.Click
         Dim lin_ex_est As Integer = COEFICIENTESDataGridView.CurrentCell.RowIndex
-        COEFICIENTESDataGridView.Rows.RemoveAt(lin_ex_est)
+        COEFICIENTESDataGridView.DataSource.RemoveAt(lin_ex_est)
     End Sub
 
     ''' <summary>
