@@ -1,6 +1,3 @@
-' The program's forms share one UI thread: its tests run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>Drives the data-entry tabs as a user would.</summary>
 Friend Module Entrada
 
@@ -14,14 +11,6 @@ Friend Module Entrada
         Finally
             f.Close()
         End Try
-    End Sub
-
-    ''' <summary>Brings c into view, selecting each tab that holds it.</summary>
-    Sub Mostrar(c As Control)
-        For Each p As Control In {c.Parent, c.Parent.Parent, c.Parent.Parent.Parent, c.Parent.Parent.Parent.Parent}
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = p
-        Next
-        Application.DoEvents()
     End Sub
 
     Sub Clicar(b As Button)
