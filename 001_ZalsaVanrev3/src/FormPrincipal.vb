@@ -58,6 +58,9 @@ Partial Public Class FormPrincipal
         endereco = ""
         ' FORM1_LOAD reloads the default parameters, so a new project starts with the standard
         ' tables rather than empty ones.
+        ' A menu click leaves a cell being typed in open; taking the focus off the grids ends that
+        ' edit, as a grid cleared while editing (under Mono) no longer follows its table.
+        TAB_GERAL.Focus()
         BANCO_DE_DADOS.Clear()
         Call FORM1_LOAD(sender, e)
     End Sub
@@ -71,6 +74,8 @@ Partial Public Class FormPrincipal
             SaveFileDialog1.Filter = "XML (*.xml)|*.xml"
             SaveFileDialog1.ShowDialog()
             endereco = SaveFileDialog1.FileName
+            ' Ends the edit of a cell still being typed in, so its value is written too.
+            TAB_GERAL.Focus()
             BANCO_DE_DADOS.WriteXml(endereco)
         Catch
             MsgBox("Erro ao salvar o arquivo!!! Tente outra vez.")
@@ -81,6 +86,7 @@ Partial Public Class FormPrincipal
         Try
             ' The message appears before the write, so it shows even when the write then fails.
             MsgBox("Dados salvos no arquivo : " & endereco)
+            TAB_GERAL.Focus()
             BANCO_DE_DADOS.WriteXml(endereco)
         Catch
             ' With no file set yet, the write fails and the user is sent to Save As instead.
@@ -95,7 +101,8 @@ Partial Public Class FormPrincipal
         endereco = OpenFileDialog1.FileName()
         Dim LEITARED As System.Xml.XmlReader = System.Xml.XmlReader.Create(endereco, New System.Xml.XmlReaderSettings())
         ' ReadXml merges into existing rows, so the tables are cleared first to avoid mixing two
-        ' projects.
+        ' projects. The focus leaves the grids first, ending an open cell edit as in NOVO_ARQUIVO.
+        TAB_GERAL.Focus()
         BANCO_DE_DADOS.Clear()
         BANCO_DE_DADOS.ReadXml(LEITARED)
         LEITARED.Close()
