@@ -1,5 +1,7 @@
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Starts the program as its own start does and drives it as a user would.</summary>
 Public Module Ui
 
