@@ -16,11 +16,7 @@ Public Class ArquivoTests
 
     ''' <summary>Types texto in a cell of g, on its tab, and leaves the edit open.</summary>
     Private Sub Digitar(g As DataGridView, coluna As Integer, linha As Integer, texto As String)
-        Dim c As Control = g
-        Do Until TypeOf c Is Form
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = c
-            c = c.Parent
-        Loop
+        Ui.Mostrar(g)
         g.Select()
         g.CurrentCell = g(coluna, linha)
         g.BeginEdit(True)
