@@ -14,15 +14,6 @@ Public Class ArquivoTests
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xml")
     End Function
 
-    ''' <summary>Types texto in a cell of g, on its tab, and leaves the edit open.</summary>
-    Private Sub Digitar(g As DataGridView, coluna As Integer, linha As Integer, texto As String)
-        Ui.Mostrar(g)
-        g.Select()
-        g.CurrentCell = g(coluna, linha)
-        g.BeginEdit(True)
-        g.EditingControl.Text = texto
-    End Sub
-
     <Fact>
     Public Sub SalvarComoNovoEAbrirDevolvemCadaGrade()
         Dim f As FormPrincipal = Ui.AbrirPrograma()
@@ -38,13 +29,13 @@ Public Class ArquivoTests
             b.PILARES_CARGAS.AddPILARES_CARGASRow("P2", "50", "1", "0", Nothing)
             b.SOL_BROCA.AddSOL_BROCARow("B25", "3", "1", "B1", "92 %", "44 %", "R$ 471")
             b.COEFICIENTES(0).BROCA = "0,9"
-            Digitar(g, 4, 1, "2")
+            Escrever(g, 4, 1, "2")
             Ui.Responder(Sub() f.SalvarComoToolStripMenuItem.PerformClick(), arquivo)
-            Digitar(g, 0, 0, "P9")
+            Escrever(g, 0, 0, "P9")
             Ui.Responder(Sub() f.NovoToolStripMenuItem.PerformClick())
             Assert.Empty(Linhas(g))
             Assert.Equal("0,85", f.COEFICIENTESDataGridView(1, 0).FormattedValue)
-            Digitar(f.COEFICIENTESDataGridView, 1, 3, "7")
+            Escrever(f.COEFICIENTESDataGridView, 1, 3, "7")
             Assert.Empty(Ui.Responder(Sub() f.AbrirToolStripMenuItem.PerformClick(), arquivo))
             Assert.Equal({"1|N_A|12|ARGILA"}, Linhas(f.FURO_01DataGridView))
             Assert.Equal({"1||8|AREIA"}, Linhas(f.FURO_02DataGridView))
@@ -66,7 +57,7 @@ Public Class ArquivoTests
         Try
             f.BANCO_DE_DADOS.PILARES_CARGAS.AddPILARES_CARGASRow("P1", "35", "0", "0", "1")
             Assert.Equal({"Dados salvos no arquivo : "}, Ui.Responder(Sub() f.SalvarToolStripMenuItem.PerformClick(), arquivo))
-            Digitar(f.PILARES_CARGAS_DGV_BROCA, 0, 0, "P7")
+            Escrever(f.PILARES_CARGAS_DGV_BROCA, 0, 0, "P7")
             Assert.Equal({"Dados salvos no arquivo : " & arquivo}, Ui.Responder(Sub() f.SalvarToolStripMenuItem.PerformClick()))
             Dim lido As New BANCO_DE_DADOS()
             lido.ReadXml(arquivo)

@@ -22,8 +22,7 @@ Public Class CalculoTests
     End Function
 
     Friend Shared Function Calcular(f As FormPrincipal, botao As Button) As List(Of String)
-        Ui.Mostrar(botao)
-        Return Ui.Responder(Sub() botao.PerformClick())
+        Return Ui.Responder(Sub() Clicar(botao))
     End Function
 
     Private Function Linha(r As DataRow) As String

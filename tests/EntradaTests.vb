@@ -1,8 +1,6 @@
 ''' <summary>Drives the data-entry tabs as a user would.</summary>
 Friend Module Entrada
 
-    Private Const Oculto As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-
     ''' <summary>Opens the program, runs acao on it and closes it.</summary>
     Sub Programa(acao As Action(Of FormPrincipal))
         Dim f As FormPrincipal = Ui.AbrirPrograma()
@@ -30,12 +28,18 @@ Friend Module Entrada
         GetType(Control).GetMethod(evento, Oculto).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>Types texto into cell (col, lin) of g and leaves the cell.</summary>
-    Sub Digitar(g As DataGridView, col As Integer, lin As Integer, texto As String)
+    ''' <summary>Types texto into cell (col, lin) of g, on its tab, and leaves the edit open.</summary>
+    Sub Escrever(g As DataGridView, col As Integer, lin As Integer, texto As String)
         Mostrar(g)
+        g.Select()
         g.CurrentCell = g(col, lin)
         g.BeginEdit(True)
         g.EditingControl.Text = texto
+    End Sub
+
+    ''' <summary>Types texto into cell (col, lin) of g and leaves the cell.</summary>
+    Sub Digitar(g As DataGridView, col As Integer, lin As Integer, texto As String)
+        Escrever(g, col, lin, texto)
         g.EndEdit()
     End Sub
 

@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' <summary>Starts the program as its own start does and drives it as a user would.</summary>
 Public Module Ui
 
-    Private Const Oculto As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Friend Const Oculto As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     ''' <summary>Runs the program's start (My.MyApplication.OnCreateMainForm) and shows the main form.</summary>
     Public Function AbrirPrograma() As FormPrincipal
