@@ -77,4 +77,21 @@ Public Class CalculoTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PrimeiroMetroQueJaSuportaOBlocoDeUmaEstaca()
+        Dim f As FormPrincipal = Preparar("RAIZ")
+        Try
+            For Each r As BANCO_DE_DADOS.FURO_01Row In f.BANCO_DE_DADOS.FURO_01
+                r.NSPT = "20"
+            Next
+            Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f, f.CALCULAR_RAIZ))
+            ' The first metre holds 2,55 tf, more than B1's 0,45 tf: P2 (12,45 tf on B1) is met at
+            ' 3 m (14,19); cost (0,18 + 0,05 x 3) x 342,11 + 3 x 100.
+            Assert.Equal("R25|3|1|B1|87,74 % |25,5 % | R$ 412,9", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(1)))
+            Assert.Equal("766,85", f.SOMA_RAIZ.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class

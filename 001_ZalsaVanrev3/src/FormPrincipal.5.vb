@@ -310,14 +310,12 @@ Partial Public Class FormPrincipal
                 If X0 <= COMP_CA Then
                     ' When ENT column 1 is null, the pile count is chosen from the COMP table:
                     ' take the last row whose capacity (column y_est + 2) is below VAMX, then the first row after
-                    ' it with a larger count. Last throws InvalidOperationException if no row
-                    ' is below VAMX, so the first COMP row must hold a value below any
-                    ' expected load.
+                    ' it with a larger count. With no row below VAMX, the first row is taken.
                     If IsDBNull(BANCO_DE_DADOS.Tables(ET(TIPO_ESTACA, "ENT")).Rows(I_PILAR).Item(1)) Then
                         ABA_ESTACAS = ET(TIPO_ESTACA, "COMP")
                         Dim LINHA_COMP As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                                      Where LINHA.Item(y_est + 2) < VAMX
-                                                     Select LINHA.Item(0)).Last
+                                                     Select LINHA.Item(0)).LastOrDefault
                         Dim N_COMP As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                                  Where LINHA.Item(0) > LINHA_COMP
                                                  Select LINHA.Item(0)).ElementAtOrDefault(0)
@@ -336,7 +334,7 @@ Partial Public Class FormPrincipal
                             ABA_ESTACAS = ET(TIPO_ESTACA, "TRAC")
                             Dim LINHA_TRAC As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                                          Where Math.Abs(CDbl(LINHA.Item(y_est + 2))) < Math.Abs(VAMN)
-                                                         Select LINHA.Item(0)).Last
+                                                         Select LINHA.Item(0)).LastOrDefault
                             Dim N_TRAC = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                           Where LINHA.Item(0) > LINHA_TRAC
                                           Select LINHA.Item(0)).ElementAtOrDefault(0)
@@ -349,7 +347,7 @@ Partial Public Class FormPrincipal
                             ABA_ESTACAS = ET(TIPO_ESTACA, "COMP")
                             Dim LINHA_TRAC As Integer = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                                          Where LINHA.Item(y_est + 2) < VAMN
-                                                         Select LINHA.Item(0)).Last
+                                                         Select LINHA.Item(0)).LastOrDefault
                             Dim N_TRAC = (From LINHA In BANCO_DE_DADOS.Tables(ABA_ESTACAS).AsEnumerable()
                                           Where LINHA.Item(0) > LINHA_TRAC
                                           Select LINHA.Item(0)).ElementAtOrDefault(0)
