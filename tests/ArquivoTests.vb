@@ -29,14 +29,22 @@ Public Class ArquivoTests
             b.PILARES_CARGAS.AddPILARES_CARGASRow("P2", "50", "1", "0", Nothing)
             b.SOL_BROCA.AddSOL_BROCARow("B25", "3", "1", "B1", "92 %", "44 %", "R$ 471")
             b.COEFICIENTES(0).BROCA = "0,9"
+            Ui.Mostrar(f.CLIENTETextBox)
+            f.CLIENTETextBox.Select()
+            f.CLIENTETextBox.Text = "Obra Quatro"
+            f.RUATextBox.Select()
+            f.RUATextBox.Text = "Rua A"
             Escrever(g, 4, 1, "2")
             Ui.Responder(Sub() f.SalvarComoToolStripMenuItem.PerformClick(), arquivo)
             Escrever(g, 0, 0, "P9")
             Ui.Responder(Sub() f.NovoToolStripMenuItem.PerformClick())
             Assert.Empty(Linhas(g))
+            Assert.Equal("", f.CLIENTETextBox.Text)
             Assert.Equal("0,85", f.COEFICIENTESDataGridView(1, 0).FormattedValue)
             Escrever(f.COEFICIENTESDataGridView, 1, 3, "7")
+            Assert.Contains("<CLIENTE>Obra Quatro</CLIENTE>", File.ReadAllText(arquivo))
             Assert.Empty(Ui.Responder(Sub() f.AbrirToolStripMenuItem.PerformClick(), arquivo))
+            Assert.Equal({"Obra Quatro", "Rua A"}, {f.CLIENTETextBox.Text, f.RUATextBox.Text})
             Assert.Equal({"1|N_A|12|ARGILA"}, Linhas(f.FURO_01DataGridView))
             Assert.Equal({"1||8|AREIA"}, Linhas(f.FURO_02DataGridView))
             Assert.Equal({"B25|25|40|0,05|0,79"}, Linhas(f.EST_BROCADataGridView))

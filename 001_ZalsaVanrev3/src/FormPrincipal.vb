@@ -118,6 +118,7 @@ Partial Public Class FormPrincipal
         Call ALTERA_DGVCOMBOBOX_ROTULO_FURO(FURO_05DataGridView)
         Call ALTERA_DGVCOMBOBOX_ROTULO_FURO(FURO_06DataGridView)
         Call LIBERA_CALCULO()
+        BANCO_DE_DADOS.DADOS_OBRA.Rows.Add()
         ' Runs on every load and on NOVO_ARQUIVO, overwriting the soil and pile tables with the
         ' defaults.
         Call RECUPERAR_DADOS_PADRAO(sender, e)
