@@ -21,7 +21,7 @@ Public Class CalculoTests
         Return f
     End Function
 
-    Friend Shared Function Calcular(f As FormPrincipal, botao As Button) As List(Of String)
+    Friend Shared Function Calcular(botao As Button) As List(Of String)
         Return Ui.Responder(Sub() Clicar(botao))
     End Function
 
@@ -33,7 +33,7 @@ Public Class CalculoTests
     Public Sub RaizPeloBotaoEscolheBlocoEstacaEEmbutimento()
         Dim f As FormPrincipal = Preparar("RAIZ")
         Try
-            Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f, f.CALCULAR_RAIZ))
+            Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f.CALCULAR_RAIZ))
             Dim b As BANCO_DE_DADOS = f.BANCO_DE_DADOS
             Assert.Equal("R25|25|100|0,05|0,79", Linha(b.EST_RAIZ(0)))
             Assert.Equal({"BL1|B1|1|0,18|99999999", "BL2|B2|2|0,35|0,8"}, b.DEF_BLOCO.Select(AddressOf Linha))
@@ -56,7 +56,7 @@ Public Class CalculoTests
         Dim f As FormPrincipal = Preparar("RAIZ")
         Try
             f.BANCO_DE_DADOS.ENT_RAIZ.AddENT_RAIZRow(Nothing, "5", Nothing, Nothing)
-            Calcular(f, f.CALCULAR_RAIZ)
+            Calcular(f.CALCULAR_RAIZ)
             ' At 5 m B1 holds 6,45 tf (9,36) and costs (0,18 + 0,25) x 342,11 + 500, less than B2.
             Assert.Equal("R25|5|1|B1|68,91 % |13,21 % | R$ 647,11", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(0)))
         Finally
@@ -69,7 +69,7 @@ Public Class CalculoTests
         Dim f As FormPrincipal = Preparar("LAMA")
         Try
             f.BANCO_DE_DADOS.DEFINICOES(5).CUSTO_MAT = "500"
-            Calcular(f, f.CALCULAR_LAMA)
+            Calcular(f.CALCULAR_LAMA)
             ' Lama soil beta 0,9 gives 4,6 tf at 4 m; concrete at the lama row's 500: 0,55 x 500 + 400.
             Assert.Equal("R25|4|2|B2|74,73 % |44,28 % | R$ 675", Linha(f.BANCO_DE_DADOS.SOL_LAMA(0)))
         Finally
@@ -84,7 +84,7 @@ Public Class CalculoTests
             For Each r As BANCO_DE_DADOS.FURO_01Row In f.BANCO_DE_DADOS.FURO_01
                 r.NSPT = "20"
             Next
-            Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f, f.CALCULAR_RAIZ))
+            Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f.CALCULAR_RAIZ))
             ' The first metre holds 2,55 tf, more than B1's 0,45 tf: P2 (12,45 tf on B1) is met at
             ' 3 m (14,19); cost (0,18 + 0,05 x 3) x 342,11 + 3 x 100.
             Assert.Equal("R25|3|1|B1|87,74 % |25,5 % | R$ 412,9", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(1)))

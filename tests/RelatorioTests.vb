@@ -11,8 +11,8 @@ Public Class RelatorioTests
             f.BANCO_DE_DADOS.EST_LAMA.AddEST_LAMARow("L30", "30", "120", Nothing, Nothing)
             ' A blank solution row, as Adicionar Linha leaves on a tab that was never calculated.
             f.BANCO_DE_DADOS.SOL_BROCA.AddSOL_BROCARow(Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-            CalculoTests.Calcular(f, f.CALCULAR_RAIZ)
-            CalculoTests.Calcular(f, f.CALCULAR_LAMA)
+            CalculoTests.Calcular(f.CALCULAR_RAIZ)
+            CalculoTests.Calcular(f.CALCULAR_LAMA)
             Ui.Mostrar(f.CLIENTETextBox)
             f.CLIENTETextBox.Text = "Obra Teste"
             f.MaskedTextBox1.Text = "15122026"
