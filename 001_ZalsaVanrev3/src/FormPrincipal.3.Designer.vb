@@ -219,7 +219,7 @@ Partial Class FormPrincipal
         '
         'DataGridViewTextBoxColumn69
         '
-        Me.DataGridViewTextBoxColumn69.DataPropertyName = "LARGURA"
+        Me.DataGridViewTextBoxColumn69.DataPropertyName = "COMPRIMENTO"
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.DataGridViewTextBoxColumn69.DefaultCellStyle = DataGridViewCellStyle3
         Me.DataGridViewTextBoxColumn69.HeaderText = "C (m)"
@@ -228,7 +228,7 @@ Partial Class FormPrincipal
         '
         'DataGridViewTextBoxColumn73
         '
-        Me.DataGridViewTextBoxColumn73.DataPropertyName = "COMPRIMENTO"
+        Me.DataGridViewTextBoxColumn73.DataPropertyName = "LARGURA"
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.DataGridViewTextBoxColumn73.DefaultCellStyle = DataGridViewCellStyle4
         Me.DataGridViewTextBoxColumn73.HeaderText = "L (m)"
@@ -1571,7 +1571,7 @@ Partial Class FormPrincipal
         '
         'DataGridViewTextBoxColumn102
         '
-        Me.DataGridViewTextBoxColumn102.DataPropertyName = "ALTURA"
+        Me.DataGridViewTextBoxColumn102.DataPropertyName = "COMPRIMENTO"
         DataGridViewCellStyle41.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.DataGridViewTextBoxColumn102.DefaultCellStyle = DataGridViewCellStyle41
         Me.DataGridViewTextBoxColumn102.HeaderText = "C (m)"
@@ -1579,7 +1579,7 @@ Partial Class FormPrincipal
         '
         'DataGridViewTextBoxColumn103
         '
-        Me.DataGridViewTextBoxColumn103.DataPropertyName = "COMPRIMENTO"
+        Me.DataGridViewTextBoxColumn103.DataPropertyName = "ALTURA"
         DataGridViewCellStyle42.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.DataGridViewTextBoxColumn103.DefaultCellStyle = DataGridViewCellStyle42
         Me.DataGridViewTextBoxColumn103.HeaderText = "H (m)"
