@@ -196,6 +196,24 @@ Public Class BlocosTests
     End Sub
 
     <Fact>
+    Public Sub CadaMedidaVaiParaOCampoDoSeuCabecalho()
+        Dim campos As New Dictionary(Of String, String) From {{"C(m)", "COMPRIMENTO"}, {"L(m)", "LARGURA"}, {"H(m)", "ALTURA"}}
+        Programa(Sub(f)
+                     For Each b In Blocos(f)
+                         Clicar(b.Adicionar)
+                         Dim linha As DataRow = CType(b.Grade.Rows(0).DataBoundItem, DataRowView).Row
+                         For Each c As DataGridViewColumn In b.Grade.Columns
+                             Dim campo As String = Nothing
+                             If campos.TryGetValue(c.HeaderText.Replace(" ", ""), campo) AndAlso linha.Table.Columns.Contains(campo) Then
+                                 Digitar(b.Grade, c.Index, 0, CStr(c.Index))
+                                 Assert.Equal(CStr(c.Index), linha(campo))
+                             End If
+                         Next
+                     Next
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ApagarLinhaTiraOBlocoSelecionado()
         Programa(Sub(f)
                      For Each b In Blocos(f)
