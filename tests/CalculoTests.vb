@@ -58,7 +58,7 @@ Public Class CalculoTests
             f.BANCO_DE_DADOS.ENT_RAIZ.AddENT_RAIZRow(Nothing, "5", Nothing, Nothing)
             Calcular(f.CALCULAR_RAIZ)
             ' At 5 m B1 holds 6,45 tf (9,36) and costs (0,18 + 0,25) x 342,11 + 500, less than B2.
-            Assert.Equal("R25|5|1|B1|68,91 % |13,21 % | R$ 647,11", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(0)))
+            Assert.Equal("R25|5|1|B1|68,91 % |14,11 % | R$ 647,11", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(0)))
         Finally
             f.Close()
         End Try
@@ -87,8 +87,31 @@ Public Class CalculoTests
             Assert.Equal({"CÁLCULO EFETUADO!!!"}, Calcular(f.CALCULAR_RAIZ))
             ' The first metre holds 2,55 tf, more than B1's 0,45 tf: P2 (12,45 tf on B1) is met at
             ' 3 m (14,19); cost (0,18 + 0,05 x 3) x 342,11 + 3 x 100.
-            Assert.Equal("R25|3|1|B1|87,74 % |25,5 % | R$ 412,9", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(1)))
+            Assert.Equal("R25|3|1|B1|87,74 % |27,24 % | R$ 412,9", Linha(f.BANCO_DE_DADOS.SOL_RAIZ(1)))
             Assert.Equal("766,85", f.SOMA_RAIZ.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BlocoDeTresEstacasComMomentos()
+        Dim f As FormPrincipal = Preparar("RAIZ")
+        Try
+            Dim b As BANCO_DE_DADOS = f.BANCO_DE_DADOS
+            b.BLOCO_3_T_1.AddBLOCO_3_T_1Row("B3", "0,8", "1,5", "1,4", "0,4", "0,5")
+            b.BLOCO_3_T_2.AddBLOCO_3_T_2Row("B3L", "0,8", "0,5", "0,5", "1,4")
+            b.PILARES_CARGAS(0).MOMENTO_X = "1"
+            b.PILARES_CARGAS(0).MOMENTO_Y = "1"
+            b.PILARES_CARGAS(1).CARGA_VERTICAL = "2,125"
+            b.PILARES_CARGAS(1).MOMENTO_Y = "7,6"
+            Calcular(f.CALCULAR_RAIZ)
+            ' P1 on B3 (volume 0,88): 8,2 / 3 less 1 / (0,866 x 0,8), and 8,2 / 3 + 1 / (1,732 x 0,8)
+            ' -+ 1 / 0,8 give piles of 1,29, 2,21 and 4,71 tf: 4 m. B3L, with only My in its
+            ' formula, does not take a pillar with Mx.
+            Assert.Equal("R25|4|3|B3|76,01 % |16,61 % | R$ 769,48", Linha(b.SOL_RAIZ(0)))
+            ' P2 on B2 pulls its least loaded pile by 1,5 - 9,5 = -8 tf, more than the steel holds.
+            Assert.Equal("0|0|0|0|0|0|10000000000", Linha(b.SOL_RAIZ(1)))
         Finally
             f.Close()
         End Try

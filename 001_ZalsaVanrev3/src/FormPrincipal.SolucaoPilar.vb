@@ -161,6 +161,7 @@ Partial Public Class FormPrincipal
            "PILAR", "CON", "BLOCO", "VMAX", "VMIN", "ROT_EST", "QK", "QS", "EMBUT", "PRECO", "QTD", "RESIS_C", "RESIS_T", "FSG", "FSE"))
         For x = ROW_INI_BLOCOS To ROW_FIM_BLOCOS
             ReDim estacas(n_estacas_res_Linha_E, COMP)
+            VAMX = 0
             ''''''PASSANDO A ESPESSURA DO BLOCO
             ALTURA_BLOCO = CType(BANCO_DE_DADOS.DEFINICOES.Rows(I_COEFIC).Item(3), Double)
             '''''''''PASSANDO COMPRIMENTO DE DISTRIBUIÇÃO
@@ -201,7 +202,7 @@ Partial Public Class FormPrincipal
                 TIP_BL = 3
                 VAM1 = (p_y + COMP_BRAÇO) / 3 - p_x / (0.866 * COMP_CA)
                 VAM2 = ((p_y + COMP_BRAÇO) / 3 + p_x / (1.732 * COMP_CA)) - (d / COMP_CA)
-                VAM2 = ((p_y + COMP_BRAÇO) / 3 - p_x / (1.732 * COMP_CA)) + (d / COMP_CA)
+                Con1 = ((p_y + COMP_BRAÇO) / 3 + p_x / (1.732 * COMP_CA)) + (d / COMP_CA)
                 If VAM1 > VAM2 Then
                     VAM3 = VAM1
                 Else
@@ -285,8 +286,8 @@ Partial Public Class FormPrincipal
                 VAMX = (p_y + COMP_BRAÇO) / 9 + (p_x + d) / (6 * COMP_CA)
                 VAMN = (p_y + COMP_BRAÇO) / 9 - (p_x + d) / (6 * COMP_CA)
             End If
-            ' VAMX stays 0 until one of the layout formulas above has set it, so unmatched
-            ' block types are skipped up to that point.
+            ' VAMX is set to 0 for each block row, so a block type that no layout formula
+            ' above matches is skipped.
             If VAMX = 0 Then
                 Continue For
             End If
@@ -298,9 +299,9 @@ Partial Public Class FormPrincipal
                 PT = BANCO_DE_DADOS.COEFICIENTE_SEGURANCA.Rows(I_COEFIC).Item(4)
                 ' RK is PT percent of TIP_EST. For example, PT 0.5 and TIP_EST 1000 give RK 5.
                 RK = (PT / 100) * TIP_EST
-                ' 0.7142857142857143 is 1/1.4. RK_R combines both terms, while RK_E keeps only
-                ' the RK term.
-                RK_R = 0.7142857142857143 * (0.85 * COEF_SEGU_3 * TIP_EST * 100 / COEF_SEGU_1) + 50000 * RK / COEF_SEGU_2
+                ' 0.7142857142857143 is 1/1.4, applied to both terms of RK_R, while RK_E keeps
+                ' only the RK term.
+                RK_R = 0.7142857142857143 * ((0.85 * COEF_SEGU_3 * TIP_EST * 100 / COEF_SEGU_1) + 50000 * RK / COEF_SEGU_2)
                 RK_E = 0.7142857142857143 * (50000 * RK / COEF_SEGU_2)
                 QK = BANCO_DE_DADOS.Tables(ET(TIPO_ESTACA, "EST")).Rows(y_est).Item(TEN_ADM_2)
                 ' The pile is only checked when X0, which is 2.5 times EST column 1 divided by
@@ -384,19 +385,20 @@ Partial Public Class FormPrincipal
                     TENSAO_ADM_1 = 0
                     TENSAO_ADM_2 = 0
                 End If
-                ' A zero capacity becomes 0.1 so the division below stays finite. Any pile
-                ' load above 0.1 then gives a ratio above 1, so the candidate is rejected.
+                ' A zero capacity becomes 0.1 (-0.1 against a pulled pile, as TRAC capacities
+                ' are negative) so the division below stays finite. Any pile load above 0.1
+                ' then gives a ratio above 1, so the candidate is rejected.
                 If TENSAO_ADM_1 = 0 Then
                     TENSAO_ADM_1 = 0.1
                 End If
                 If TENSAO_ADM_2 = 0 Then
-                    TENSAO_ADM_2 = 0.1
+                    TENSAO_ADM_2 = If(VAMN < 0, -0.1, 0.1)
                 End If
                 ' D2 and D1 are utilisation ratios, and a candidate passes only when both are
                 ' at most 1. For example, VAMX 250 against TENSAO_ADM_1 300 gives 0.833, which
                 ' the grid shows as "83.33 %".
                 D2 = Math.Max((VAMX / TENSAO_ADM_1), (VAMN / TENSAO_ADM_2))
-                D1 = Math.Max(VAMX / RK_R, VAMN / RK_E)
+                D1 = Math.Max(VAMX / RK_R, Math.Abs(VAMN) / RK_E)
                 '''''''''''''''''''''''''
                 If D2 > 1 Or D1 > 1 Then
                     Continue For
