@@ -66,6 +66,9 @@ Public Class ArquivoTests
             f.BANCO_DE_DADOS.PILARES_CARGAS.AddPILARES_CARGASRow("P1", "35", "0", "0", "1")
             Assert.Equal({"Dados salvos no arquivo : "}, Ui.Responder(Sub() f.SalvarToolStripMenuItem.PerformClick(), arquivo))
             Escrever(f.PILARES_CARGAS_DGV_BROCA, 0, 0, "P7")
+            ' Salvar Como cancelled writes nothing.
+            Ui.Responder(Sub() f.SalvarComoToolStripMenuItem.PerformClick())
+            Assert.DoesNotContain("P7", File.ReadAllText(arquivo))
             Assert.Equal({"Dados salvos no arquivo : " & arquivo}, Ui.Responder(Sub() f.SalvarToolStripMenuItem.PerformClick()))
             Dim lido As New BANCO_DE_DADOS()
             lido.ReadXml(arquivo)

@@ -72,7 +72,7 @@ Partial Public Class FormPrincipal
     Private Sub SALVAR_COMO(sender As Object, e As EventArgs) Handles SalvarComoToolStripMenuItem.Click
         Try
             SaveFileDialog1.Filter = "XML (*.xml)|*.xml"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             endereco = SaveFileDialog1.FileName
             ' Ends the edit of a cell still being typed in, so its value is written too.
             TAB_GERAL.Focus()
