@@ -32,6 +32,28 @@ Public Class RelatorioTests
     End Function
 
     <Fact>
+    Public Sub CanceladoOuSemPastaNaoGravaSobreAObra()
+        Dim f As FormPrincipal = CalculoTests.Preparar("RAIZ")
+        Dim obra As String = Path.Combine(Path.GetTempPath(), "obra.xml")
+        Try
+            CalculoTests.Calcular(f.CALCULAR_RAIZ)
+            Ui.Responder(Sub() f.SalvarComoToolStripMenuItem.PerformClick(), obra)
+            ' Cancelled, or into a folder that is not there: the report is written nowhere, and
+            ' not over the project file.
+            For Each menu In {f.ResumoToolStripMenuItem, f.ResultadosToolStripMenuItem}
+                Assert.Empty(Ui.Responder(Sub() menu.PerformClick()))
+                Assert.Equal({"Erro ao salvar o arquivo!!! Tente outra vez."}, Ui.Responder(Sub() menu.PerformClick(), Path.Combine(Path.GetTempPath(), "nao_ha", "r.pdf")))
+            Next
+            Dim lido As New BANCO_DE_DADOS()
+            lido.ReadXml(obra)
+            Assert.Equal("P1", lido.PILARES_CARGAS(0).PILAR)
+        Finally
+            f.Close()
+            File.Delete(obra)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ResumoMostraQuantidadesPorEmbutimentoESecao()
         Dim texto As String = GerarPdf(Function(f) f.ResumoToolStripMenuItem)
         ' Raiz: two piles of R25 at 3 m and two at 5 m; Lama the same with L30.

@@ -98,13 +98,14 @@ Partial Public Class FormPrincipal
         Dim escritorPdf As PdfWriter
         Try
             SaveFileDialog1.Filter = "PDF (*.pdf)|*.pdf"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             Dim endereco As String = SaveFileDialog1.FileName
             escritorPdf = PdfWriter.GetInstance(doc, New FileStream(endereco, FileMode.Create))
             doc.Open()
         Catch ex As Exception
-            escritorPdf = PdfWriter.GetInstance(doc, New FileStream(endereco, FileMode.Create))
-            doc.Open()
+            ' The chosen file could not be opened (in use, or its folder gone): nothing is written.
+            MsgBox("Erro ao salvar o arquivo!!! Tente outra vez.")
+            Exit Sub
         End Try
 
         'CRIA FONTES PARA SEREM UTILIZADAS POSTERIORMENTE
@@ -292,13 +293,14 @@ Partial Public Class FormPrincipal
         Dim escritorPdf As PdfWriter
         Try
             SaveFileDialog1.Filter = "PDF (*.pdf)|*.pdf"
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             Dim endereco As String = SaveFileDialog1.FileName
             escritorPdf = PdfWriter.GetInstance(doc, New FileStream(endereco, FileMode.Create))
             doc.Open()
         Catch ex As Exception
-            escritorPdf = PdfWriter.GetInstance(doc, New FileStream(endereco, FileMode.Create))
-            doc.Open()
+            ' The chosen file could not be opened (in use, or its folder gone): nothing is written.
+            MsgBox("Erro ao salvar o arquivo!!! Tente outra vez.")
+            Exit Sub
         End Try
 
         'CRIA FONTES PARA SEREM UTILIZADAS POSTERIORMENTE
