@@ -85,6 +85,9 @@ Public Class FurosTests
         Programa(Sub(f)
                      For Each furo In Furos(f)
                          Mostrar(furo.Limite)
+                         furo.Limite.Text = ""
+                         Clicar(furo.Alterar)
+                         Assert.Equal(0, furo.Grade.RowCount)
                          furo.Limite.Text = "3"
                          Clicar(furo.Alterar)
                          Assert.Equal("1,2,3", Coluna(furo.Grade, 0))

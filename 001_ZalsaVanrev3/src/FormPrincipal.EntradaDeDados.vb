@@ -71,10 +71,10 @@ Partial Public Class FormPrincipal
         ' i is a Short, so the requested row count must stay within 32767.
         Dim i As Short
 
-        ' The text is converted to a number here, so it must hold a whole number. Rows are only
-        ' ever added, never removed, when the number is lower than the row count.
-        If tb_SDG_Inicio.Rows.Count < textbox.Text Then
-            For i = tb_SDG_Inicio.Rows.Count + 1 To textbox.Text
+        ' Val reads the text as a number, so an empty box counts as 0 and adds no rows. Rows are
+        ' only ever added, never removed, when the number is lower than the row count.
+        If tb_SDG_Inicio.Rows.Count < Val(textbox.Text) Then
+            For i = tb_SDG_Inicio.Rows.Count + 1 To Val(textbox.Text)
                 ' The loop counter goes into the first column. With 5 rows and "8" typed, new rows
                 ' 6, 7 and 8 are added.
                 tb_SDG_Inicio.Rows.Add(i)
@@ -212,7 +212,9 @@ Partial Public Class FormPrincipal
     End Sub
 
     Private Sub Dgv_Pds_EditingControlShowing1(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles FURO_01DataGridView.EditingControlShowing
-        ' The digit filter is attached only when the cell being edited is in column 2.
+        ' The grid reuses its editing control, so the digit filter is taken off first and
+        ' attached again only when the cell being edited is in column 2.
+        RemoveHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         If CType(sender, DataGridView).CurrentCell.ColumnIndex = 2 Then
             AddHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         End If
@@ -229,6 +231,7 @@ Partial Public Class FormPrincipal
 
 
     Private Sub Dgv_Pds_EditingControlShowing2(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles FURO_02DataGridView.EditingControlShowing, FURO_03DataGridView.EditingControlShowing, FURO_04DataGridView.EditingControlShowing, FURO_05DataGridView.EditingControlShowing, FURO_06DataGridView.EditingControlShowing
+        RemoveHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         If CType(sender, DataGridView).CurrentCell.ColumnIndex = 2 Then
             AddHandler e.Control.KeyPress, AddressOf travarletra_KeyPress
         End If
